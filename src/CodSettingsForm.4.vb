@@ -71,9 +71,9 @@ Partial Public Class CodSettingsForm
         End If
         '消費税率区分がフォーマット未登録など表示できないデータが登録されていたらデフォルト値
         If DBHelper.GetString(dt_t070podstgmst("tax_rate_kbn")).Trim() = "" Then
-            ' A blank stored rate falls back to the first row of the same sorted code list, so
+            ' A blank stored rate falls back to the first code of the same sorted code list, so
             ' that list must not be empty here either.
-            cmbTax_rate_kbn.SelectedValue = Core.ReplaceNullValueAsString(Entity.T070CodMst.GetCodeListSort("消費税率区分").Rows(0)("code_ryaku_nm"), "").Trim
+            cmbTax_rate_kbn.SelectedValue = Core.ReplaceNullValueAsString(Entity.T070CodMst.GetCodeListSort("消費税率区分").Rows(0)("code_no"), "").Trim
         Else
             cmbTax_rate_kbn.SelectedValue = DBHelper.GetString(dt_t070podstgmst("tax_rate_kbn")).Trim
         End If
