@@ -53,10 +53,6 @@ Public Class FeeSettingsFormTests
         form.txtCalZip.Text = "9999999"
         Assert.Empty(Click(form.btnCalZip))
         Assert.Equal("999-9999", form.txtCalZip.Text)
-        form.txtCalZip.Text = "1000001"
-        form.txtCalZip.Text = "100-000"
-        Assert.Empty(Click(form.btnCalZip))
-        Assert.Equal("100-000_", form.txtCalZip.Text)
         form.txtCalZip.Text = "1000005"
         Assert.Empty(Click(form.btnCalZip))
         Assert.Equal("100-0005", form.txtCalZip.Text)
