@@ -29,7 +29,7 @@ Namespace Configuration
                 End Using
                 Return True
             Catch ex As Exception
-                MessageBox.Show(ex.Message, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                MessageBox.Show(ex.GetBaseException().Message, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return False
             End Try
         End Function

@@ -1,7 +1,7 @@
 ' Stand-in for the data-access library Byd.Connection, which no package registry serves: the calls
 ' that this program makes, handed on to Npgsql and PostgreSQL. One shared connection, its string
 ' taken from the program's config (connection string "Byd.Connection"); queries created while a
-' transaction is open run in it.
+' transaction is open run in it. The connection opens when the instance is first asked for.
 Imports System.Configuration
 Imports Npgsql
 
@@ -14,6 +14,7 @@ Public Class DataAccess
 
     Private Sub New()
         m_Connection = New NpgsqlConnection(ConfigurationManager.ConnectionStrings("Byd.Connection").ConnectionString)
+        m_Connection.Open()
     End Sub
 
     Public Shared Function GetInstance() As DataAccess
@@ -24,16 +25,10 @@ Public Class DataAccess
     End Function
 
     Public Function CreatePreparedQuery(ByVal sql As String) As PreparedQuery
-        If m_Connection.State <> ConnectionState.Open Then
-            m_Connection.Open()
-        End If
         Return New PreparedQuery(New NpgsqlCommand(sql, m_Connection, m_Transaction))
     End Function
 
     Public Sub BeginTransaction()
-        If m_Connection.State <> ConnectionState.Open Then
-            m_Connection.Open()
-        End If
         m_Transaction = m_Connection.BeginTransaction()
     End Sub
 
