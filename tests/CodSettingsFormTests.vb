@@ -1,5 +1,6 @@
 Imports System.Reflection
 Imports Npgsql
+Imports jp.pelrora.LabelPrintClient.Z01I01V01.Configuration
 Imports Xunit
 
 ''' <summary>代引関連設定マスタ, opened as the program opens it.</summary>
@@ -149,6 +150,16 @@ Public Class CodSettingsFormTests
         Assert.Equal({"代引関連設定を更新します。よろしいですか？", "代引関連設定の登録が完了しました。"}, Click(form.btnSubmit))
         row = StoredRow()
         Assert.Equal({"代引次郎", "2"}, {row("kanyusya_nm"), row("tax_rate_kbn")})
+
+        ' With confirmation messages turned off in the settings, the save goes ahead unasked.
+        SystemContext.AllowConfirmMsg = False
+        Try
+            form.SubscriberName.Text = "代引三郎"
+            Assert.Equal({"代引関連設定の登録が完了しました。"}, Click(form.btnSubmit))
+            Assert.Equal("代引三郎", StoredRow()("kanyusya_nm"))
+        Finally
+            SystemContext.AllowConfirmMsg = True
+        End Try
     End Sub
 
     <Fact>
