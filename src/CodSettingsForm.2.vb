@@ -180,14 +180,7 @@ Partial Public Class CodSettingsForm
         End If
 
         '*********デバック用**********************
-        '作業用ログインユーザー
-        SystemContext.ComMemberID = "001"
-        SystemContext.ComPcID = "001"
-        SystemContext.LoginGroupID = "001"
-        SystemContext.LoginGroupNM = "テスト用グループ"
-        SystemContext.LoginUserNM = "試験　花子"
-        SystemContext.LoginUserID = "testuser"
-
+        '作業用ログインユーザー（SystemContext のログインは呼び出し側のものを使う）
         LoginGroupId = "101"
         LoginUserId = "101"
         LoginUserNm = "テスト５"

@@ -136,11 +136,10 @@ Partial Public Class CodSettingsForm
                             Exit Sub
                         End If
                     End If
-                    Dim r_len As Integer = Me.txtFURIKAE_ACCOUNT1.Text.Length
-                    ' When the field is enabled, the length check above has ensured at least five
-                    ' characters before the first and last are read.
-                    Dim L_Kigou As String = Me.txtFURIKAE_ACCOUNT1.Text.Substring(0, 1)
-                    Dim R_Kigou As String = Me.txtFURIKAE_ACCOUNT1.Text.Substring(r_len - 1, 1)
+                    ' The first and last characters are read even when the field is disabled and
+                    ' may be empty; Left and Right then give "" instead of throwing.
+                    Dim L_Kigou As String = Strings.Left(Me.txtFURIKAE_ACCOUNT1.Text, 1)
+                    Dim R_Kigou As String = Strings.Right(Me.txtFURIKAE_ACCOUNT1.Text, 1)
 
                     If txtFURIKAE_ACCOUNT1.Enabled = True Then
                         ' The mark must start with 0 and end with 0. For example, "01230" passes
@@ -195,11 +194,9 @@ Partial Public Class CodSettingsForm
                             Exit Sub
                         End If
                     End If
-                    Dim r_len As Integer = Me.txtSOGO_ACCOUNT1.Text.Length
-                    ' The same pattern as the transfer mark, read after the five-character minimum
-                    ' when enabled.
-                    Dim L_Kigou As String = Me.txtSOGO_ACCOUNT1.Text.Substring(0, 1)
-                    Dim R_Kigou As String = Me.txtSOGO_ACCOUNT1.Text.Substring(r_len - 1, 1)
+                    ' The same pattern as the transfer mark, safe on an empty disabled field.
+                    Dim L_Kigou As String = Strings.Left(Me.txtSOGO_ACCOUNT1.Text, 1)
+                    Dim R_Kigou As String = Strings.Right(Me.txtSOGO_ACCOUNT1.Text, 1)
 
                     If txtSOGO_ACCOUNT1.Enabled = True Then
                         ' Here the mark must start with 1 and end with 0. For example, "12340"
@@ -237,10 +234,8 @@ Partial Public Class CodSettingsForm
                         End If
                     End If
                     '②-口座番号、数字 右１桁目が1以外の場合、エラー
-                    Dim R3_len As Integer = Me.txtSOGO_ACCOUNT3.Text.Length
-                    ' When enabled, the two-character minimum above means the last character
-                    ' exists.
-                    Dim R3_Kigou As String = Me.txtSOGO_ACCOUNT3.Text.Substring(R3_len - 1, 1)
+                    ' Right gives "" when the field is disabled and empty.
+                    Dim R3_Kigou As String = Strings.Right(Me.txtSOGO_ACCOUNT3.Text, 1)
                     If txtSOGO_ACCOUNT3.Enabled = True Then
                         ' For type "4" the account number must also end in 1. For example, "51"
                         ' passes and "50" is rejected.

@@ -165,6 +165,7 @@ Partial Public Class CodSettingsForm
             txtSHITEN_CD.BackColor = Color.White
             txtSHITEN_NM.BackColor = Color.White
             cmbKINYUKIKAN_SBT.BackColor = Color.White
+            cmbBANK_ACCOUNT_SBT.BackColor = Color.White
             txtBANK_ACCOUNT.BackColor = Color.White
             SubscriberName.BackColor = Color.White
 

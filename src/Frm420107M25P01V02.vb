@@ -117,14 +117,7 @@ Public Class Frm420107M25P01V02
         If SystemContext.Initialize() = False Then
             Exit Sub
         End If
-        ' This constructor writes fixed login values into SystemContext. InitializeForm later
-        ' displays them.
-        SystemContext.ComMemberID = "001"
-        SystemContext.ComPcID = "001"
-        SystemContext.LoginGroupID = "001"
-        SystemContext.LoginGroupNM = "テストグループ"
-        SystemContext.LoginUserNM = "テスト　ユーザー"
-        SystemContext.LoginUserID = "testuser"
+        ' The login in SystemContext is the caller's, left as it is. InitializeForm later displays it.
         Me.LoginGroupId = "101"
         Me.LoginUserId = "101"
         Me.LoginUserNm = "テスト５"

@@ -28,6 +28,11 @@ Public Class CodSettingsFormTests
         Assert.Equal("2", form.cmbTax_rate_kbn.Value)
         Assert.True(form.rdoMatomeUse0.Checked)
         Assert.Equal("0", form.cmbMatomeUse.SelectedValue)
+
+        ' A login that the caller has set is shown and kept, not replaced by the test login.
+        SystemContext.LoginUserNM = "郵便　太郎"
+        Assert.Equal("郵便　太郎", Open(New CodSettingsForm()).UserID.Text)
+        Assert.Equal("郵便　太郎", SystemContext.LoginUserNM)
     End Sub
 
     <Fact>

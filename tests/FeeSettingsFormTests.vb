@@ -1,3 +1,4 @@
+Imports jp.pelrora.LabelPrintClient.Z01I01V01.Configuration
 Imports Xunit
 
 ''' <summary>料金設定マスタ, opened as the program opens it with its form ID.</summary>
@@ -13,7 +14,7 @@ Public Class FeeSettingsFormTests
     <Fact>
     Public Sub Open_ShowsLoginAndDefaultsOrTheStoredRow()
         Dim form As Frm420107M25P01V02 = Open(New Frm420107M25P01V02())
-        Assert.Equal({"001", "テストグループ", "テスト　ユーザー", "テスト５"}, {form.Member.Text, form.GroupName.Text, form.UserID.Text, form.lblLOGIN_USER_NM.Text})
+        Assert.Equal({"001", "テスト用グループ", "試験　花子", "テスト５"}, {form.Member.Text, form.GroupName.Text, form.UserID.Text, form.lblLOGIN_USER_NM.Text})
         Assert.True(form.rdoHassoKbn1.Checked AndAlso form.rdoUnchinPrintKbn0.Checked AndAlso form.rdoNouhinKbn0.Checked AndAlso form.rdoSpecalUnchinKbn0.Checked)
         Assert.False(form.GroupBox3.Enabled)
 
@@ -22,6 +23,10 @@ Public Class FeeSettingsFormTests
         Assert.True(form.rdoHassoKbn2.Checked AndAlso form.rdoUnchinPrintKbn1.Checked AndAlso form.rdoNouhinKbn2.Checked AndAlso form.rdoSpecalUnchinKbn2.Checked)
         Assert.Equal({"12345", "678", "新宿", "渋谷"}, {form.txtCustomerNo.Text, form.txtAcceptNo.Text, form.txtAcceptName.Text, form.txtAnotherShopNm.Text})
         Assert.True(form.chkAnotherShopKbn.Checked)
+
+        ' A login that the caller has set is kept.
+        SystemContext.LoginGroupNM = "郵便グループ"
+        Assert.Equal("郵便グループ", Open(New Frm420107M25P01V02()).GroupName.Text)
     End Sub
 
     <Fact>

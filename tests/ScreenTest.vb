@@ -6,8 +6,8 @@ Imports Xunit
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Base of the screen tests: the rows of the test login (member 001, PC 001, user 101, as the
-''' screens' parameterless constructors set it) are set aside before each test and put back after,
+''' Base of the screen tests: the login is the start's, and the rows of the test login (member 001,
+''' PC 001, user 101, as the start and the screens' parameterless constructors set it) are set aside before each test and put back after,
 ''' and each message box that opens is recorded and answered.
 ''' </summary>
 Public MustInherit Class ScreenTest
@@ -25,6 +25,7 @@ Public MustInherit Class ScreenTest
     Protected ReadOnly Messages As New List(Of String)
 
     Protected Sub New()
+        Program.SetStartLogin()
         For Each table As String In KeyedTables
             m_Saved(table) = Query("SELECT * FROM " & table & " WHERE " & LoginKeys)
             Execute("DELETE FROM " & table & " WHERE " & LoginKeys)
