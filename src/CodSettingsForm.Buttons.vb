@@ -29,7 +29,7 @@ Partial Public Class CodSettingsForm
         kbn = cmbDAIBIKI_SOKIN_KBN.Value.ToString().Trim()
         ' With option 2 selected, type "0" is treated as "2" for the checks that follow. The combo
         ' itself keeps "0" until the normalisation further down.
-        If RemittanceOption2.Checked = True And kbn.Trim = "0" Then
+        If rdoSOKINKBN_02.Checked = True And kbn.Trim = "0" Then
 
             kbn = "2"
         End If
@@ -43,11 +43,11 @@ Partial Public Class CodSettingsForm
         'RQC11224-1 2020.05.12 遊メール利用　追加対応　END
 
         '加入者名（漢字）チェック
-        If Not RemittanceOption1.Checked Then
+        If Not rdoSOKINKBN_01.Checked Then
             '郵便振込の場合
-            If Me.SubscriberName.Text.Trim = String.Empty Then
+            If Me.txtKANYUSYA_NM.Text.Trim = String.Empty Then
                 MessageBox.Show(MessageManger.GetMessage("E0742019001", "加入者名(漢字)"), "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Me.SubscriberName.Focus()
+                Me.txtKANYUSYA_NM.Focus()
                 Exit Sub
             End If
             ' One of the two kana lines is enough; the error appears only when both are blank.
@@ -59,9 +59,9 @@ Partial Public Class CodSettingsForm
         Else
             '※郵便振込以外の場合ラベルNM.CMM.42.0.10.025 4-3 b)
             If Me.cmbDAIBIKI_SOKIN_KBN.SelectedIndex <> 0 Then
-                If Me.SubscriberName.Text.Trim = String.Empty Then
+                If Me.txtKANYUSYA_NM.Text.Trim = String.Empty Then
                     MessageBox.Show(MessageManger.GetMessage("E0742019001", "加入者名(漢字)"), "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                    Me.SubscriberName.Focus()
+                    Me.txtKANYUSYA_NM.Focus()
                     Exit Sub
                 End If
                 If Me.txtKANYUSYA_KN1.Text.Trim = String.Empty And Me.txtKANYUSYA_KN2.Text.Trim = String.Empty Then
@@ -99,7 +99,7 @@ Partial Public Class CodSettingsForm
 
         ' kbn was rewritten only under option 2, so this still sees the raw "0" under option 1 and
         ' skips the kana requirement.
-        If Me.RemittanceOption1.Checked = True And kbn.Trim = "0" Then
+        If Me.rdoSOKINKBN_01.Checked = True And kbn.Trim = "0" Then
             Flag_Enable = True
         Else
 
@@ -116,7 +116,7 @@ Partial Public Class CodSettingsForm
 
         End If
 
-        If Me.RemittanceOption1.Checked = True Then
+        If Me.rdoSOKINKBN_01.Checked = True Then
             '代引・送金区分が郵便振込の場合
             Select Case ControlComGetter(cmbDAIBIKI_SOKIN_KBN).Trim()
                 ' Types "2" and "3" check the transfer account fields. "4" checks the other
@@ -316,7 +316,7 @@ Partial Public Class CodSettingsForm
         ' The combo is rewritten only after every check has passed, so a rejected submit leaves
         ' the user's "0" showing. It happens before the confirmation, so a cancel still leaves "2"
         ' in the combo.
-        If Me.RemittanceOption2.Checked = True And cmbDAIBIKI_SOKIN_KBN.Value.ToString().Trim() = "0" Then
+        If Me.rdoSOKINKBN_02.Checked = True And cmbDAIBIKI_SOKIN_KBN.Value.ToString().Trim() = "0" Then
 
             cmbDAIBIKI_SOKIN_KBN.Value = "2"
 

@@ -60,7 +60,7 @@ Partial Class CodSettingsForm
     Friend WithEvents LabelEx14 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
     Friend WithEvents txtKANYUSYA_KN2 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.EditText
     Friend WithEvents LabelEx21 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
-    Friend WithEvents SubscriberName As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.EditText
+    Friend WithEvents txtKANYUSYA_NM As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.EditText
     Friend WithEvents LabelEx13 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
     Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
     Friend WithEvents LabelEx20 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx

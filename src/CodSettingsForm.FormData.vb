@@ -81,16 +81,16 @@ Partial Public Class CodSettingsForm
         '掃引区分
         If dt_t070podstgmst.Item("sokin_kbn").ToString = "0" Then
             ' A sokin_kbn other than 0 or 1 leaves both remittance options unchanged. The
-            ' change handler below only acts when RemittanceOption1 is checked.
-            RemittanceOption1.Checked = True
+            ' change handler below only acts when rdoSOKINKBN_01 is checked.
+            rdoSOKINKBN_01.Checked = True
         ElseIf dt_t070podstgmst.Item("sokin_kbn").ToString = "1" Then
-            RemittanceOption2.Checked = True
+            rdoSOKINKBN_02.Checked = True
         End If
 
         '代引き/掃引区分
         cmbDAIBIKI_SOKIN_KBN.Value = Core.ReplaceNullValueAsString(dt_t070podstgmst("daibiki_sokin_kbn"), String.Empty)
         '差出人名
-        SubscriberName.Text = Core.ReplaceNullValueAsString(dt_t070podstgmst("kanyusya_nm"), String.Empty)
+        txtKANYUSYA_NM.Text = Core.ReplaceNullValueAsString(dt_t070podstgmst("kanyusya_nm"), String.Empty)
         '振替口座
         txtFURIKAE_ACCOUNT1.Text = Core.ReplaceNullValueAsString(dt_t070podstgmst("furikae_account1"), String.Empty)
         ' The account texts are loaded after cmbDAIBIKI_SOKIN_KBN.Value is set. Any clearing
@@ -275,15 +275,15 @@ Partial Public Class CodSettingsForm
     Private Sub cmbDAIBIKI_SOKIN_KBN_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cmbDAIBIKI_SOKIN_KBN.SelectedIndexChanged
         '掃引区分の1つ目が選択されている場合
         '区分に応じて「振替口座」「総合口座」の入力可否を切り替える。
-        If RemittanceOption1.Checked Then
+        If rdoSOKINKBN_01.Checked Then
             ' The value is trimmed so that padded codes still match the literals below.
             Dim daibikiSokinKbn As String = ControlComGetter(cmbDAIBIKI_SOKIN_KBN).Trim
             ' Codes 0 and 1 use neither account group, so both are disabled, greyed and
             ' emptied.
             If daibikiSokinKbn = "0" OrElse daibikiSokinKbn = "1" Then  '包括で掃引の時
 
-                SubscriberName.Enabled = True
-                SubscriberName.BackColor = Color.White
+                txtKANYUSYA_NM.Enabled = True
+                txtKANYUSYA_NM.BackColor = Color.White
                 '振込口座
                 txtFURIKAE_ACCOUNT1.Enabled = False
                 txtFURIKAE_ACCOUNT2.Enabled = False
@@ -316,8 +316,8 @@ Partial Public Class CodSettingsForm
 
                 ' Codes 2 and 3 use only the transfer account. The comprehensive account
                 ' fields are greyed and cleared, while the transfer fields keep their text.
-                SubscriberName.Enabled = True
-                SubscriberName.BackColor = Color.White
+                txtKANYUSYA_NM.Enabled = True
+                txtKANYUSYA_NM.BackColor = Color.White
                 txtFURIKAE_ACCOUNT1.Enabled = True
                 txtFURIKAE_ACCOUNT2.Enabled = True
                 txtFURIKAE_ACCOUNT3.Enabled = True
@@ -337,8 +337,8 @@ Partial Public Class CodSettingsForm
             ElseIf daibikiSokinKbn = "4" Then  'ゆうちょ銀行の場合
                 ' Code 4 uses only the comprehensive account, and the transfer account fields
                 ' are cleared.
-                SubscriberName.Enabled = True
-                SubscriberName.BackColor = Color.White
+                txtKANYUSYA_NM.Enabled = True
+                txtKANYUSYA_NM.BackColor = Color.White
                 '振込口座
                 txtFURIKAE_ACCOUNT1.Enabled = False
                 txtFURIKAE_ACCOUNT2.Enabled = False
@@ -413,7 +413,7 @@ Partial Public Class CodSettingsForm
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub rdoSOKINKBN_01_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemittanceOption1.CheckedChanged
+    Private Sub rdoSOKINKBN_01_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdoSOKINKBN_01.CheckedChanged
         ' When both remittance options share a group, one switch raises this handler and its
         ' sibling, so ShohizeStateChange3 runs twice per switch.
         Call ShohizeStateChange3()
@@ -425,7 +425,7 @@ Partial Public Class CodSettingsForm
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub rdoSOKINKBN_02_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemittanceOption2.CheckedChanged
+    Private Sub rdoSOKINKBN_02_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdoSOKINKBN_02.CheckedChanged
         Call ShohizeStateChange3()
     End Sub
 

@@ -7,11 +7,11 @@ Partial Public Class CodSettingsForm
 
     '代引送金金額の属性
     Private Sub ShohizeStateChange3()
-        ' With RemittanceOption1 checked, the bank fields are disabled and the combo value decides
+        ' With rdoSOKINKBN_01 checked, the bank fields are disabled and the combo value decides
         ' which transfer account group opens. Otherwise the bank fields open, and the combo and
         ' both account groups are locked. Disabled fields take the form's BackColor; enabled ones
         ' are White.
-        If RemittanceOption1.Checked = True Then
+        If rdoSOKINKBN_01.Checked = True Then
             '対象でない場合に属性を無効にする
             If cmbDAIBIKI_SOKIN_KBN.Enabled = True Then
                 txtKINYUKIKAN_CD.Enabled = False
@@ -33,7 +33,7 @@ Partial Public Class CodSettingsForm
             ' The block above never changes cmbDAIBIKI_SOKIN_KBN.Enabled, so exactly one of the
             ' two blocks runs. The combo's Enabled state works as a marker. It is False only after
             ' the Else branch has run, so this block applies the layout once, when the screen
-            ' switches into RemittanceOption1, and then re-enables the combo.
+            ' switches into rdoSOKINKBN_01, and then re-enables the combo.
             If cmbDAIBIKI_SOKIN_KBN.Enabled = False Then
                 '代引送金物区分を変更した場合に属性を設定する
                 Select Case ControlComGetter(cmbDAIBIKI_SOKIN_KBN).Trim()
@@ -78,8 +78,8 @@ Partial Public Class CodSettingsForm
                     ' Types "2" and "3" open the FURIKAE account fields and clear the SOGO ones.
                     ' Type "4" does the reverse.
                     Case "2", "3"
-                        SubscriberName.Enabled = True
-                        SubscriberName.BackColor = Color.White
+                        txtKANYUSYA_NM.Enabled = True
+                        txtKANYUSYA_NM.BackColor = Color.White
                         txtFURIKAE_ACCOUNT1.Enabled = True
                         txtFURIKAE_ACCOUNT2.Enabled = True
                         txtFURIKAE_ACCOUNT3.Enabled = True
@@ -114,8 +114,8 @@ Partial Public Class CodSettingsForm
                         cmbBANK_ACCOUNT_SBT.BackColor = Me.BackColor
                         txtBANK_ACCOUNT.BackColor = Me.BackColor
                     Case "4"
-                        SubscriberName.Enabled = True
-                        SubscriberName.BackColor = Color.White
+                        txtKANYUSYA_NM.Enabled = True
+                        txtKANYUSYA_NM.BackColor = Color.White
                         txtFURIKAE_ACCOUNT1.Enabled = False
                         txtFURIKAE_ACCOUNT2.Enabled = False
                         txtFURIKAE_ACCOUNT3.Enabled = False
@@ -159,7 +159,7 @@ Partial Public Class CodSettingsForm
             cmbKINYUKIKAN_SBT.Enabled = True
             cmbBANK_ACCOUNT_SBT.Enabled = True
             txtBANK_ACCOUNT.Enabled = True
-            SubscriberName.Enabled = True
+            txtKANYUSYA_NM.Enabled = True
             txtKINYUKIKAN_CD.BackColor = Color.White
             txtKINYUKIKAN_NM.BackColor = Color.White
             txtSHITEN_CD.BackColor = Color.White
@@ -167,17 +167,17 @@ Partial Public Class CodSettingsForm
             cmbKINYUKIKAN_SBT.BackColor = Color.White
             cmbBANK_ACCOUNT_SBT.BackColor = Color.White
             txtBANK_ACCOUNT.BackColor = Color.White
-            SubscriberName.BackColor = Color.White
+            txtKANYUSYA_NM.BackColor = Color.White
 
             ' In this branch the combo is locked on its current value. Every case ends with
-            ' SubscriberName enabled and White, whatever was set earlier in the same case. Text is
+            ' txtKANYUSYA_NM enabled and White, whatever was set earlier in the same case. Text is
             ' kept only in the account group that matches the value: FURIKAE for "2" and "3", SOGO
-            ' for "4", and neither for "0" and "1". Switching back to RemittanceOption1 therefore
+            ' for "4", and neither for "0" and "1". Switching back to rdoSOKINKBN_01 therefore
             ' shows the earlier entries in the group that opens.
             Select Case ControlComGetter(cmbDAIBIKI_SOKIN_KBN).Trim()
                 Case "0", "1"
-                    SubscriberName.Enabled = True
-                    SubscriberName.BackColor = Color.White
+                    txtKANYUSYA_NM.Enabled = True
+                    txtKANYUSYA_NM.BackColor = Color.White
                     txtFURIKAE_ACCOUNT1.Enabled = False
                     txtFURIKAE_ACCOUNT2.Enabled = False
                     txtFURIKAE_ACCOUNT3.Enabled = False
@@ -200,11 +200,11 @@ Partial Public Class CodSettingsForm
 
                     cmbDAIBIKI_SOKIN_KBN.Enabled = False
                     cmbDAIBIKI_SOKIN_KBN.BackColor = Me.BackColor
-                    SubscriberName.Enabled = True
-                    SubscriberName.BackColor = Color.White
+                    txtKANYUSYA_NM.Enabled = True
+                    txtKANYUSYA_NM.BackColor = Color.White
                 Case "2", "3"
-                    SubscriberName.Enabled = False
-                    SubscriberName.BackColor = Color.White
+                    txtKANYUSYA_NM.Enabled = False
+                    txtKANYUSYA_NM.BackColor = Color.White
                     txtFURIKAE_ACCOUNT1.Enabled = False
                     txtFURIKAE_ACCOUNT2.Enabled = False
                     txtFURIKAE_ACCOUNT3.Enabled = False
@@ -224,11 +224,11 @@ Partial Public Class CodSettingsForm
 
                     cmbDAIBIKI_SOKIN_KBN.Enabled = False
                     cmbDAIBIKI_SOKIN_KBN.BackColor = Me.BackColor
-                    SubscriberName.Enabled = True
-                    SubscriberName.BackColor = Color.White
+                    txtKANYUSYA_NM.Enabled = True
+                    txtKANYUSYA_NM.BackColor = Color.White
                 Case "4"
-                    SubscriberName.Enabled = False
-                    SubscriberName.BackColor = Me.BackColor
+                    txtKANYUSYA_NM.Enabled = False
+                    txtKANYUSYA_NM.BackColor = Me.BackColor
                     txtFURIKAE_ACCOUNT1.Enabled = False
                     txtFURIKAE_ACCOUNT2.Enabled = False
                     txtFURIKAE_ACCOUNT3.Enabled = False
@@ -248,8 +248,8 @@ Partial Public Class CodSettingsForm
 
                     cmbDAIBIKI_SOKIN_KBN.Enabled = False
                     cmbDAIBIKI_SOKIN_KBN.BackColor = Me.BackColor
-                    SubscriberName.Enabled = True
-                    SubscriberName.BackColor = Color.White
+                    txtKANYUSYA_NM.Enabled = True
+                    txtKANYUSYA_NM.BackColor = Color.White
             End Select
         End If
     End Sub

@@ -14,8 +14,8 @@ Partial Class CodSettingsForm
         Me.Label5 = New System.Windows.Forms.Label()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.Panel7 = New System.Windows.Forms.Panel()
-        Me.RemittanceOption1 = New jp.pelrora.LabelPrintClient.Z01I01V01.Controls.RadioButtonEx()
-        Me.RemittanceOption2 = New jp.pelrora.LabelPrintClient.Z01I01V01.Controls.RadioButtonEx()
+        Me.rdoSOKINKBN_01 = New jp.pelrora.LabelPrintClient.Z01I01V01.Controls.RadioButtonEx()
+        Me.rdoSOKINKBN_02 = New jp.pelrora.LabelPrintClient.Z01I01V01.Controls.RadioButtonEx()
         Me.txtKANYUSYA_KN1 = New jp.pelrora.LabelPrintClient.Z01I01V01.Controls.EditText()
         Me.GroupBox6 = New System.Windows.Forms.GroupBox()
         Me.Panel6 = New System.Windows.Forms.Panel()
@@ -36,7 +36,7 @@ Partial Class CodSettingsForm
         Me.LabelEx14 = New jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx()
         Me.txtKANYUSYA_KN2 = New jp.pelrora.LabelPrintClient.Z01I01V01.Controls.EditText()
         Me.LabelEx21 = New jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx()
-        Me.SubscriberName = New jp.pelrora.LabelPrintClient.Z01I01V01.Controls.EditText()
+        Me.txtKANYUSYA_NM = New jp.pelrora.LabelPrintClient.Z01I01V01.Controls.EditText()
         Me.LabelEx13 = New jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx()
         Me.cmbMatomeUse = New jp.pelrora.LabelPrintClient.Z01I01V01.Controls.DropDown()
         Me.LabelEx12 = New jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx()
@@ -119,7 +119,7 @@ Partial Class CodSettingsForm
         CType(Me.LabelEx14, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.txtKANYUSYA_KN2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.LabelEx21, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.SubscriberName, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtKANYUSYA_NM, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.LabelEx13, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.LabelEx12, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupBox5.SuspendLayout()
@@ -208,7 +208,7 @@ Partial Class CodSettingsForm
         Me.GroupBox1.Controls.Add(Me.LabelEx14)
         Me.GroupBox1.Controls.Add(Me.txtKANYUSYA_KN2)
         Me.GroupBox1.Controls.Add(Me.LabelEx21)
-        Me.GroupBox1.Controls.Add(Me.SubscriberName)
+        Me.GroupBox1.Controls.Add(Me.txtKANYUSYA_NM)
         Me.GroupBox1.Controls.Add(Me.LabelEx13)
         Me.GroupBox1.Controls.Add(Me.cmbMatomeUse)
         Me.GroupBox1.Controls.Add(Me.LabelEx12)
@@ -243,42 +243,42 @@ Partial Class CodSettingsForm
         '
         'Panel7
         '
-        Me.Panel7.Controls.Add(Me.RemittanceOption1)
-        Me.Panel7.Controls.Add(Me.RemittanceOption2)
+        Me.Panel7.Controls.Add(Me.rdoSOKINKBN_01)
+        Me.Panel7.Controls.Add(Me.rdoSOKINKBN_02)
         Me.Panel7.Location = New System.Drawing.Point(160, 284)
         Me.Panel7.Name = "Panel7"
         Me.Panel7.Size = New System.Drawing.Size(276, 30)
         Me.Panel7.TabIndex = 5
         '
-        'RemittanceOption1
+        'rdoSOKINKBN_01
         '
-        Me.RemittanceOption1.AutoSize = True
-        Me.RemittanceOption1.CanCustomilze = True
-        Me.RemittanceOption1.Checked = True
-        Me.RemittanceOption1.Group = CType(0, jp.pelrora.LabelPrintClient.Z01I01V01.Controls.GroupKey)
-        Me.RemittanceOption1.GuideText = Nothing
-        Me.RemittanceOption1.Location = New System.Drawing.Point(17, 10)
-        Me.RemittanceOption1.Name = "rdoSOKINKBN_01"
-        Me.RemittanceOption1.Size = New System.Drawing.Size(80, 16)
-        Me.RemittanceOption1.TabIndex = 1
-        Me.RemittanceOption1.TabStop = True
-        Me.RemittanceOption1.Text = "ゆうちょ銀行"
-        Me.RemittanceOption1.UseVisualStyleBackColor = True
-        Me.RemittanceOption1.Value = True
+        Me.rdoSOKINKBN_01.AutoSize = True
+        Me.rdoSOKINKBN_01.CanCustomilze = True
+        Me.rdoSOKINKBN_01.Checked = True
+        Me.rdoSOKINKBN_01.Group = CType(0, jp.pelrora.LabelPrintClient.Z01I01V01.Controls.GroupKey)
+        Me.rdoSOKINKBN_01.GuideText = Nothing
+        Me.rdoSOKINKBN_01.Location = New System.Drawing.Point(17, 10)
+        Me.rdoSOKINKBN_01.Name = "rdoSOKINKBN_01"
+        Me.rdoSOKINKBN_01.Size = New System.Drawing.Size(80, 16)
+        Me.rdoSOKINKBN_01.TabIndex = 1
+        Me.rdoSOKINKBN_01.TabStop = True
+        Me.rdoSOKINKBN_01.Text = "ゆうちょ銀行"
+        Me.rdoSOKINKBN_01.UseVisualStyleBackColor = True
+        Me.rdoSOKINKBN_01.Value = True
         '
-        'RemittanceOption2
+        'rdoSOKINKBN_02
         '
-        Me.RemittanceOption2.AutoSize = True
-        Me.RemittanceOption2.CanCustomilze = True
-        Me.RemittanceOption2.Group = CType(0, jp.pelrora.LabelPrintClient.Z01I01V01.Controls.GroupKey)
-        Me.RemittanceOption2.GuideText = Nothing
-        Me.RemittanceOption2.Location = New System.Drawing.Point(141, 10)
-        Me.RemittanceOption2.Name = "rdoSOKINKBN_02"
-        Me.RemittanceOption2.Size = New System.Drawing.Size(104, 16)
-        Me.RemittanceOption2.TabIndex = 2
-        Me.RemittanceOption2.Text = "ゆうちょ銀行以外"
-        Me.RemittanceOption2.UseVisualStyleBackColor = True
-        Me.RemittanceOption2.Value = False
+        Me.rdoSOKINKBN_02.AutoSize = True
+        Me.rdoSOKINKBN_02.CanCustomilze = True
+        Me.rdoSOKINKBN_02.Group = CType(0, jp.pelrora.LabelPrintClient.Z01I01V01.Controls.GroupKey)
+        Me.rdoSOKINKBN_02.GuideText = Nothing
+        Me.rdoSOKINKBN_02.Location = New System.Drawing.Point(141, 10)
+        Me.rdoSOKINKBN_02.Name = "rdoSOKINKBN_02"
+        Me.rdoSOKINKBN_02.Size = New System.Drawing.Size(104, 16)
+        Me.rdoSOKINKBN_02.TabIndex = 2
+        Me.rdoSOKINKBN_02.Text = "ゆうちょ銀行以外"
+        Me.rdoSOKINKBN_02.UseVisualStyleBackColor = True
+        Me.rdoSOKINKBN_02.Value = False
         '
         'txtKANYUSYA_KN1
         '
@@ -604,26 +604,26 @@ Partial Class CodSettingsForm
         Me.LabelEx21.Text = "加入者名（半角ｶﾅ）"
         Me.LabelEx21.Value = "加入者名（半角ｶﾅ）"
         '
-        'SubscriberName
+        'txtKANYUSYA_NM
         '
-        Me.SubscriberName.AllowSpace = False
-        Me.SubscriberName.BackColor = System.Drawing.Color.White
-        Me.SubscriberName.BgColor = System.Drawing.Color.White
-        Me.SubscriberName.CanCustomilze = True
-        Me.SubscriberName.FocusColor = System.Drawing.Color.LightBlue
-        Me.SubscriberName.Format = Nothing
-        Me.SubscriberName.Group = CType(0, jp.pelrora.LabelPrintClient.Z01I01V01.Controls.GroupKey)
-        Me.SubscriberName.GuideText = Nothing
-        Me.SubscriberName.HighLightText = True
-        Me.SubscriberName.ImeMode = System.Windows.Forms.ImeMode.Hiragana
-        Me.SubscriberName.IsRequired = False
-        Me.SubscriberName.LinkLabelControl = Nothing
-        Me.SubscriberName.Location = New System.Drawing.Point(122, 208)
-        Me.SubscriberName.MaxLength = 100
-        Me.SubscriberName.Name = "txtKANYUSYA_NM"
-        Me.SubscriberName.Size = New System.Drawing.Size(467, 19)
-        Me.SubscriberName.TabIndex = 2
-        Me.SubscriberName.Value = ""
+        Me.txtKANYUSYA_NM.AllowSpace = False
+        Me.txtKANYUSYA_NM.BackColor = System.Drawing.Color.White
+        Me.txtKANYUSYA_NM.BgColor = System.Drawing.Color.White
+        Me.txtKANYUSYA_NM.CanCustomilze = True
+        Me.txtKANYUSYA_NM.FocusColor = System.Drawing.Color.LightBlue
+        Me.txtKANYUSYA_NM.Format = Nothing
+        Me.txtKANYUSYA_NM.Group = CType(0, jp.pelrora.LabelPrintClient.Z01I01V01.Controls.GroupKey)
+        Me.txtKANYUSYA_NM.GuideText = Nothing
+        Me.txtKANYUSYA_NM.HighLightText = True
+        Me.txtKANYUSYA_NM.ImeMode = System.Windows.Forms.ImeMode.Hiragana
+        Me.txtKANYUSYA_NM.IsRequired = False
+        Me.txtKANYUSYA_NM.LinkLabelControl = Nothing
+        Me.txtKANYUSYA_NM.Location = New System.Drawing.Point(122, 208)
+        Me.txtKANYUSYA_NM.MaxLength = 100
+        Me.txtKANYUSYA_NM.Name = "txtKANYUSYA_NM"
+        Me.txtKANYUSYA_NM.Size = New System.Drawing.Size(467, 19)
+        Me.txtKANYUSYA_NM.TabIndex = 2
+        Me.txtKANYUSYA_NM.Value = ""
         '
         'LabelEx13
         '
@@ -1543,7 +1543,7 @@ Partial Class CodSettingsForm
         CType(Me.LabelEx14, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.txtKANYUSYA_KN2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.LabelEx21, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.SubscriberName, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtKANYUSYA_NM, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.LabelEx13, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.LabelEx12, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox5.ResumeLayout(False)

@@ -47,8 +47,8 @@ Partial Public Class CodSettingsForm
     ''' </summary>
     Private components As System.ComponentModel.IContainer
 
-    Friend WithEvents RemittanceOption1 As Controls.RadioButtonEx
-    Friend WithEvents RemittanceOption2 As Controls.RadioButtonEx
+    Friend WithEvents rdoSOKINKBN_01 As Controls.RadioButtonEx
+    Friend WithEvents rdoSOKINKBN_02 As Controls.RadioButtonEx
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label

@@ -171,13 +171,13 @@ Public Class PodStageRepository
             ElseIf (m_form.rdoTAX_CALC_KBN_2.Checked) Then
                 preQuery.SetString("tax_calc_kbn", "2")
             End If
-            If (m_form.RemittanceOption1.Checked) Then
+            If (m_form.rdoSOKINKBN_01.Checked) Then
                 preQuery.SetString("sokin_kbn", "0")
-            ElseIf (m_form.RemittanceOption2.Checked) Then
+            ElseIf (m_form.rdoSOKINKBN_02.Checked) Then
                 preQuery.SetString("sokin_kbn", "1")
             End If
             preQuery.SetString("daibiki_sokin_kbn", m_form.cmbDAIBIKI_SOKIN_KBN.Value.ToString.Trim)
-            preQuery.SetString("kanyusya_nm", m_form.SubscriberName.Text)
+            preQuery.SetString("kanyusya_nm", m_form.txtKANYUSYA_NM.Text)
             preQuery.SetString("furikae_account1", m_form.txtFURIKAE_ACCOUNT1.Text)
             preQuery.SetString("furikae_account2", m_form.txtFURIKAE_ACCOUNT2.Text)
             preQuery.SetString("furikae_account3", m_form.txtFURIKAE_ACCOUNT3.Text)
@@ -310,14 +310,14 @@ Public Class PodStageRepository
             ElseIf (m_form.rdoTAX_CALC_KBN_2.Checked) Then
                 preQuery.SetString("tax_calc_kbn", "2")
             End If
-            If (m_form.RemittanceOption1.Checked) Then
+            If (m_form.rdoSOKINKBN_01.Checked) Then
                 preQuery.SetString("sokin_kbn", "0")
-            ElseIf (m_form.RemittanceOption2.Checked) Then
+            ElseIf (m_form.rdoSOKINKBN_02.Checked) Then
                 preQuery.SetString("sokin_kbn", "1")
             End If
 
             preQuery.SetString("daibiki_sokin_kbn", m_form.cmbDAIBIKI_SOKIN_KBN.Value.ToString())
-            preQuery.SetString("kanyusya_nm", m_form.SubscriberName.Text)
+            preQuery.SetString("kanyusya_nm", m_form.txtKANYUSYA_NM.Text)
             preQuery.SetString("furikae_account1", m_form.txtFURIKAE_ACCOUNT1.Text)
             preQuery.SetString("furikae_account2", m_form.txtFURIKAE_ACCOUNT2.Text)
             preQuery.SetString("furikae_account3", m_form.txtFURIKAE_ACCOUNT3.Text)

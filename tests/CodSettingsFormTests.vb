@@ -41,7 +41,7 @@ Public Class CodSettingsFormTests
         Dim form As CodSettingsForm = Open(New CodSettingsForm())
 
         Assert.Equal({"2", "1"}, {form.cmbDAIBIKI_SOKIN_KBN.Value, form.cmbTax_rate_kbn.Value})
-        Assert.Equal({"郵便花子", "ﾕｳﾋﾞﾝ", "01230", "1", "4567"}, {form.SubscriberName.Text, form.txtKANYUSYA_KN1.Text,
+        Assert.Equal({"郵便花子", "ﾕｳﾋﾞﾝ", "01230", "1", "4567"}, {form.txtKANYUSYA_NM.Text, form.txtKANYUSYA_KN1.Text,
                      form.txtFURIKAE_ACCOUNT1.Text, form.txtFURIKAE_ACCOUNT2.Text, form.txtFURIKAE_ACCOUNT3.Text})
         Assert.True(form.txtFURIKAE_ACCOUNT1.Enabled)
         Assert.True(form.rdoTAX_CALC_KBN_1.Checked)
@@ -95,12 +95,12 @@ Public Class CodSettingsFormTests
     Public Sub RemittanceDestination_SwitchesBetweenBankAndPostalFields()
         Dim form As CodSettingsForm = Open(New CodSettingsForm())
 
-        form.RemittanceOption2.PerformClick()
+        form.rdoSOKINKBN_02.PerformClick()
         Assert.True(form.txtKINYUKIKAN_CD.Enabled)
         Assert.True(form.txtBANK_ACCOUNT.Enabled)
         Assert.False(form.cmbDAIBIKI_SOKIN_KBN.Enabled)
 
-        form.RemittanceOption1.PerformClick()
+        form.rdoSOKINKBN_01.PerformClick()
         Assert.False(form.txtKINYUKIKAN_CD.Enabled)
         Assert.True(form.cmbDAIBIKI_SOKIN_KBN.Enabled)
     End Sub
@@ -136,7 +136,7 @@ Public Class CodSettingsFormTests
     <Fact>
     Public Sub Apply_InsertsANewRowThenUpdatesIt()
         Dim form As CodSettingsForm = Open(New CodSettingsForm())
-        form.SubscriberName.Text = "代引太郎"
+        form.txtKANYUSYA_NM.Text = "代引太郎"
         form.txtKANYUSYA_KN1.Text = "ﾀﾞｲﾋﾞｷ ﾀﾛｳ"
 
         Answer(DialogResult.Cancel)
@@ -150,8 +150,8 @@ Public Class CodSettingsFormTests
 
         ' Reopened, the row shows again, and the second save updates it with the default tax rate.
         form = Open(New CodSettingsForm())
-        Assert.Equal("代引太郎", form.SubscriberName.Text)
-        form.SubscriberName.Text = "代引次郎"
+        Assert.Equal("代引太郎", form.txtKANYUSYA_NM.Text)
+        form.txtKANYUSYA_NM.Text = "代引次郎"
         Assert.Equal({"代引関連設定を更新します。よろしいですか？", "代引関連設定の登録が完了しました。"}, Click(form.btnSubmit))
         row = StoredRow()
         Assert.Equal({"代引次郎", "2"}, {row("kanyusya_nm"), row("tax_rate_kbn")})
@@ -159,7 +159,7 @@ Public Class CodSettingsFormTests
         ' With confirmation messages turned off in the settings, the save goes ahead unasked.
         SystemContext.AllowConfirmMsg = False
         Try
-            form.SubscriberName.Text = "代引三郎"
+            form.txtKANYUSYA_NM.Text = "代引三郎"
             Assert.Equal({"代引関連設定の登録が完了しました。"}, Click(form.btnSubmit))
             Assert.Equal("代引三郎", StoredRow()("kanyusya_nm"))
         Finally
@@ -170,14 +170,14 @@ Public Class CodSettingsFormTests
     <Fact>
     Public Sub Apply_FailedInsertIsRolledBack()
         Dim form As CodSettingsForm = Open(New CodSettingsForm())
-        form.SubscriberName.Text = New String("名"c, 101)
+        form.txtKANYUSYA_NM.Text = New String("名"c, 101)
         form.txtKANYUSYA_KN1.Text = "ﾒｲ"
 
         Assert.Throws(Of PostgresException)(Sub() Click(form.btnSubmit))
         Assert.Null(StoredRow())
 
         ' The shared connection is usable again: the same screen saves once the name fits.
-        form.SubscriberName.Text = "名"
+        form.txtKANYUSYA_NM.Text = "名"
         Click(form.btnSubmit)
         Assert.Equal("名", StoredRow()("kanyusya_nm"))
     End Sub
@@ -186,8 +186,8 @@ Public Class CodSettingsFormTests
     Public Sub Apply_RequiresSubscriberNamesInHalfWidthKana()
         Dim form As CodSettingsForm = Open(New CodSettingsForm())
 
-        AssertRejected(form.btnSubmit, "加入者名(漢字)が入力されていません。", form.SubscriberName)
-        form.SubscriberName.Text = "代引太郎"
+        AssertRejected(form.btnSubmit, "加入者名(漢字)が入力されていません。", form.txtKANYUSYA_NM)
+        form.txtKANYUSYA_NM.Text = "代引太郎"
         AssertRejected(form.btnSubmit, "加入者名(半角ｶﾅ)が入力されていません。", form.txtKANYUSYA_KN1)
         form.txtKANYUSYA_KN2.Text = "ﾀﾞｲﾋﾞｷ"
         form.txtKANYUSYA_KN1.Text = "ダイビキ"
@@ -201,7 +201,7 @@ Public Class CodSettingsFormTests
     <Fact>
     Public Sub Apply_ChecksTheAccountSymbolAndNumber()
         Dim form As CodSettingsForm = Open(New CodSettingsForm())
-        form.SubscriberName.Text = "代引太郎"
+        form.txtKANYUSYA_NM.Text = "代引太郎"
         form.txtKANYUSYA_KN1.Text = "ﾀﾛｳ"
 
         form.cmbDAIBIKI_SOKIN_KBN.Value = "3"
@@ -233,9 +233,9 @@ Public Class CodSettingsFormTests
     <Fact>
     Public Sub Apply_ToAnotherBank_RequiresTheBankFields()
         Dim form As CodSettingsForm = Open(New CodSettingsForm())
-        form.SubscriberName.Text = "代引太郎"
+        form.txtKANYUSYA_NM.Text = "代引太郎"
         form.txtKANYUSYA_KN1.Text = "ﾀﾛｳ"
-        form.RemittanceOption2.PerformClick()
+        form.rdoSOKINKBN_02.PerformClick()
 
         AssertRejected(form.btnSubmit, "金融機関コードは4桁で入力してください。", form.txtKINYUKIKAN_CD)
         form.txtKINYUKIKAN_CD.Text = "0001"
@@ -278,7 +278,7 @@ Public Class CodSettingsFormTests
     <Fact>
     Public Sub Cancel_ClosesWithoutSaving()
         Dim form As CodSettingsForm = Open(New CodSettingsForm())
-        form.SubscriberName.Text = "代引太郎"
+        form.txtKANYUSYA_NM.Text = "代引太郎"
 
         Assert.Empty(Click(form.btnCancel))
         Assert.False(form.Visible)

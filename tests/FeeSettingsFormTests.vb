@@ -118,7 +118,7 @@ Public Class FeeSettingsFormTests
     Public Sub BothScreens_TakeTheCallersLogin()
         Dim cod As CodSettingsForm = Open(New CodSettingsForm("102", "101", "代理　一郎", "001", "001"))
         Assert.Equal("代理　一郎", cod.lblLOGIN_USER_NM.Text)
-        cod.SubscriberName.Text = "代理"
+        cod.txtKANYUSYA_NM.Text = "代理"
         cod.txtKANYUSYA_KN1.Text = "ﾀﾞｲﾘ"
         Click(cod.btnSubmit)
         Assert.Equal("102", StoredRow()("login_group_id"))
