@@ -131,7 +131,7 @@ Partial Public Class CodSettingsForm
         '消費税課税区分
         '   0(国際郵便のみに課税), 1(国際郵便 + 代引き料金に課税)
         If dt_t070podstgmst.Item("matome_tax_kbn").ToString = "0" Then
-            ' When the check state changes, checking this runs ShohizeStateChange2, which
+            ' When the check state changes, checking this runs MatomeTaxKbnStateChange, which
             ' disables Panel5 and forces rdoMatomeTaxCalcKbn3. The calculation method is
             ' loaded after this so that the stored value wins over that forced 3.
             rdoMatomeTaxKbn0.Checked = True
@@ -186,7 +186,7 @@ Partial Public Class CodSettingsForm
                 lblMatomeUse.Text = "しない"
                 Panel2.Enabled = False
                 Panel5.Enabled = False
-                ' If this changes the check state, ShohizeStateChange2 also forces
+                ' If this changes the check state, MatomeTaxKbnStateChange also forces
                 ' rdoMatomeTaxCalcKbn3, replacing the calculation method loaded above.
                 rdoMatomeTaxKbn0.Checked = True
                 cmbMatomeUse.Enabled = False
@@ -386,14 +386,14 @@ Partial Public Class CodSettingsForm
     Private Sub rdoMatomeTaxKbn0_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles rdoMatomeTaxKbn0.CheckedChanged
         ' CheckedChanged fires on both check and uncheck. So when the two tax scope buttons
         ' share a group, switching to rdoMatomeTaxKbn1 also reaches this handler.
-        Call ShohizeStateChange2()
+        Call MatomeTaxKbnStateChange()
     End Sub
 
     ''' <summary>
     ''' 消費税課税区分に応じて計算方法の選択可否を切り替える
     ''' </summary>
     ''' <remarks></remarks>
-    Private Sub ShohizeStateChange2()
+    Private Sub MatomeTaxKbnStateChange()
         ' With tax on international mail only, the calculation method is locked to option 3
         ' and cannot be chosen.
         If rdoMatomeTaxKbn0.Checked = True Then
@@ -415,8 +415,8 @@ Partial Public Class CodSettingsForm
     ''' <remarks></remarks>
     Private Sub rdoSOKINKBN_01_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdoSOKINKBN_01.CheckedChanged
         ' When both remittance options share a group, one switch raises this handler and its
-        ' sibling, so ShohizeStateChange3 runs twice per switch.
-        Call ShohizeStateChange3()
+        ' sibling, so SokinKbnStateChange runs twice per switch.
+        Call SokinKbnStateChange()
     End Sub
 
     ''' <summary>
@@ -426,7 +426,7 @@ Partial Public Class CodSettingsForm
     ''' <param name="e"></param>
     ''' <remarks></remarks>
     Private Sub rdoSOKINKBN_02_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdoSOKINKBN_02.CheckedChanged
-        Call ShohizeStateChange3()
+        Call SokinKbnStateChange()
     End Sub
 
 #End Region

@@ -155,8 +155,8 @@ Partial Public Class CodSettingsForm
         SetFormData()
 
         ' These run after SetFormData so that the control states follow the values just loaded.
-        Call ShohizeStateChange2()
-        Call ShohizeStateChange3()
+        Call MatomeTaxKbnStateChange()
+        Call SokinKbnStateChange()
 
     End Sub
 

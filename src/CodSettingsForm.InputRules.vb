@@ -6,7 +6,7 @@ Partial Public Class CodSettingsForm
     Inherits BaseSubForm
 
     '代引送金金額の属性
-    Private Sub ShohizeStateChange3()
+    Private Sub SokinKbnStateChange()
         ' With rdoSOKINKBN_01 checked, the bank fields are disabled and the combo value decides
         ' which transfer account group opens. Otherwise the bank fields open, and the combo and
         ' both account groups are locked. Disabled fields take the form's BackColor; enabled ones
@@ -381,7 +381,7 @@ Partial Public Class CodSettingsForm
 
     End Function
 
-    Private Sub TextBox1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtKINYUKIKAN_CD.KeyPress
+    Private Sub txtKINYUKIKAN_CD_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtKINYUKIKAN_CD.KeyPress
         ' Only the ASCII digits 0 to 9 and Backspace get through. Full-width digits sort above
         ' "9"c and are rejected, as are other control characters. Only typed characters are
         ' filtered; Text set from code is not checked.
@@ -390,14 +390,14 @@ Partial Public Class CodSettingsForm
         End If
     End Sub
 
-    Private Sub TextBox2_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSHITEN_CD.KeyPress
+    Private Sub txtSHITEN_CD_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSHITEN_CD.KeyPress
         ' Same digit-and-Backspace filter as txtKINYUKIKAN_CD.
         If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And CStr(e.KeyChar) <> vbBack Then
             e.Handled = True
         End If
     End Sub
 
-    Private Sub TextBox3_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtBANK_ACCOUNT.KeyPress
+    Private Sub txtBANK_ACCOUNT_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtBANK_ACCOUNT.KeyPress
         ' Same digit-and-Backspace filter as txtKINYUKIKAN_CD.
         If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And CStr(e.KeyChar) <> vbBack Then
             e.Handled = True
