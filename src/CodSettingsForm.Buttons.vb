@@ -20,10 +20,8 @@ Partial Public Class CodSettingsForm
             Exit Sub
         End If
 
-        Dim dtPodStg As DataRow
+        Dim drPodStg As DataRow
 
-
-        Dim m_PodStgList As DataRow = service.GetPodStgList
         Dim kbn As String
 
         kbn = cmbDAIBIKI_SOKIN_KBN.Value.ToString().Trim()
@@ -105,7 +103,7 @@ Partial Public Class CodSettingsForm
 
             ' The requirement applies only while both kana fields are enabled; a disabled pair is
             ' never forced.
-            If Me.txtKANYUSYA_KN1.Enabled = True And Me.txtKANYUSYA_KN2.Enabled = True And Me.txtKANYUSYA_KN1.Enabled = True And Me.txtKANYUSYA_KN2.Enabled = True Then
+            If Me.txtKANYUSYA_KN1.Enabled = True And Me.txtKANYUSYA_KN2.Enabled = True Then
 
                 If Me.txtKANYUSYA_KN1.Text.Trim = String.Empty And Me.txtKANYUSYA_KN2.Text.Trim = String.Empty Then
                     MessageBox.Show(MessageManger.GetMessage("E0742019030", "加入者名(半角ｶﾅ)"), "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -324,9 +322,9 @@ Partial Public Class CodSettingsForm
 
         ' Existence is read after validation, just before saving, and decides insert versus update
         ' for this submit.
-        dtPodStg = service.GetPodStgList
+        drPodStg = service.GetPodStgList
 
-        If dtPodStg Is Nothing Then
+        If drPodStg Is Nothing Then
             m_ExistedRecord = False
         Else
             m_ExistedRecord = True

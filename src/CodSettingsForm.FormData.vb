@@ -35,9 +35,9 @@ Partial Public Class CodSettingsForm
     ''' </remarks>
     '''-----------------------------------------------------
     Public Sub SetFormData()
-        Dim dt_t070podstgmst As DataRow           '補助情報
-        dt_t070podstgmst = service.GetPodStgList()
-        If dt_t070podstgmst Is Nothing Then
+        Dim dr_t070podstgmst As DataRow           '補助情報
+        dr_t070podstgmst = service.GetPodStgList()
+        If dr_t070podstgmst Is Nothing Then
             ' No stored row: only these defaults are applied before returning, so the bundling
             ' availability check below never runs and the account fields keep their designer
             ' state.
@@ -52,103 +52,95 @@ Partial Public Class CodSettingsForm
         Else
             m_ExistedRecord = True
         End If
-        ' Only the three locals below read from this second fetch. Every control is filled
-        ' from dt_t070podstgmst.
-        Dim dr_t070podstgmst As DataRow = service.GetPodStgList()
-
-        Dim daibiki_sokin_kbn As String = dr_t070podstgmst("daibiki_sokin_kbn").ToString
-        Dim kinyukikan_sbt As String = dr_t070podstgmst("kinyukikan_sbt").ToString
-        Dim bank_account_sbt As String = dr_t070podstgmst("bank_account_sbt").ToString
-
         '消費税対象品処理
-        If dt_t070podstgmst.Item("tax_calc_kbn").ToString = "0" Then
+        If dr_t070podstgmst.Item("tax_calc_kbn").ToString = "0" Then
             ' A stored value other than 0, 1 or 2 leaves all three radio buttons as they were.
             rdoTAX_CALC_KBN_0.Checked = True
-        ElseIf dt_t070podstgmst.Item("tax_calc_kbn").ToString = "1" Then
+        ElseIf dr_t070podstgmst.Item("tax_calc_kbn").ToString = "1" Then
             rdoTAX_CALC_KBN_1.Checked = True
-        ElseIf dt_t070podstgmst.Item("tax_calc_kbn").ToString = "2" Then
+        ElseIf dr_t070podstgmst.Item("tax_calc_kbn").ToString = "2" Then
             rdoTAX_CALC_KBN_2.Checked = True
         End If
         '消費税率区分がフォーマット未登録など表示できないデータが登録されていたらデフォルト値
-        If DBHelper.GetString(dt_t070podstgmst("tax_rate_kbn")).Trim() = "" Then
+        If DBHelper.GetString(dr_t070podstgmst("tax_rate_kbn")).Trim() = "" Then
             ' A blank stored rate falls back to the first code of the same sorted code list, so
             ' that list must not be empty here either.
             cmbTax_rate_kbn.SelectedValue = Core.ReplaceNullValueAsString(Entity.T070CodMst.GetCodeListSort("消費税率区分").Rows(0)("code_no"), "").Trim
         Else
-            cmbTax_rate_kbn.SelectedValue = DBHelper.GetString(dt_t070podstgmst("tax_rate_kbn")).Trim
+            cmbTax_rate_kbn.SelectedValue = DBHelper.GetString(dr_t070podstgmst("tax_rate_kbn")).Trim
         End If
 
         '掃引区分
-        If dt_t070podstgmst.Item("sokin_kbn").ToString = "0" Then
+        If dr_t070podstgmst.Item("sokin_kbn").ToString = "0" Then
             ' A sokin_kbn other than 0 or 1 leaves both remittance options unchanged. The
             ' change handler below only acts when rdoSOKINKBN_01 is checked.
             rdoSOKINKBN_01.Checked = True
-        ElseIf dt_t070podstgmst.Item("sokin_kbn").ToString = "1" Then
+        ElseIf dr_t070podstgmst.Item("sokin_kbn").ToString = "1" Then
             rdoSOKINKBN_02.Checked = True
         End If
 
         '代引き/掃引区分
-        cmbDAIBIKI_SOKIN_KBN.Value = Core.ReplaceNullValueAsString(dt_t070podstgmst("daibiki_sokin_kbn"), String.Empty)
+        cmbDAIBIKI_SOKIN_KBN.Value = Core.ReplaceNullValueAsString(dr_t070podstgmst("daibiki_sokin_kbn"), String.Empty)
         '差出人名
-        txtKANYUSYA_NM.Text = Core.ReplaceNullValueAsString(dt_t070podstgmst("kanyusya_nm"), String.Empty)
+        txtKANYUSYA_NM.Text = Core.ReplaceNullValueAsString(dr_t070podstgmst("kanyusya_nm"), String.Empty)
         '振替口座
-        txtFURIKAE_ACCOUNT1.Text = Core.ReplaceNullValueAsString(dt_t070podstgmst("furikae_account1"), String.Empty)
+        txtFURIKAE_ACCOUNT1.Text = Core.ReplaceNullValueAsString(dr_t070podstgmst("furikae_account1"), String.Empty)
         ' The account texts are loaded after cmbDAIBIKI_SOKIN_KBN.Value is set. Any clearing
         ' or "0" default applied by its change handler is therefore overwritten with the
         ' stored values, so keep this order.
-        txtFURIKAE_ACCOUNT2.Text = Core.ReplaceNullValueAsString(dt_t070podstgmst("furikae_account2"), String.Empty)
-        txtFURIKAE_ACCOUNT3.Text = Core.ReplaceNullValueAsString(dt_t070podstgmst("furikae_account3"), String.Empty)
+        txtFURIKAE_ACCOUNT2.Text = Core.ReplaceNullValueAsString(dr_t070podstgmst("furikae_account2"), String.Empty)
+        txtFURIKAE_ACCOUNT3.Text = Core.ReplaceNullValueAsString(dr_t070podstgmst("furikae_account3"), String.Empty)
         '総合口座
-        txtSOGO_ACCOUNT1.Text = Core.ReplaceNullValueAsString(dt_t070podstgmst("sogo_account1"), String.Empty)
-        txtSOGO_ACCOUNT2.Text = Core.ReplaceNullValueAsString(dt_t070podstgmst("sogo_account2"), String.Empty)
-        txtSOGO_ACCOUNT3.Text = Core.ReplaceNullValueAsString(dt_t070podstgmst("sogo_account3"), String.Empty)
+        txtSOGO_ACCOUNT1.Text = Core.ReplaceNullValueAsString(dr_t070podstgmst("sogo_account1"), String.Empty)
+        txtSOGO_ACCOUNT2.Text = Core.ReplaceNullValueAsString(dr_t070podstgmst("sogo_account2"), String.Empty)
+        txtSOGO_ACCOUNT3.Text = Core.ReplaceNullValueAsString(dr_t070podstgmst("sogo_account3"), String.Empty)
         '加入者フリガナ
-        txtKANYUSYA_KN1.Text = Core.ReplaceNullValueAsString(dt_t070podstgmst("kanyusha_kn1"), String.Empty)
-        txtKANYUSYA_KN2.Text = Core.ReplaceNullValueAsString(dt_t070podstgmst("kanyusha_kn2"), String.Empty)
+        txtKANYUSYA_KN1.Text = Core.ReplaceNullValueAsString(dr_t070podstgmst("kanyusha_kn1"), String.Empty)
+        txtKANYUSYA_KN2.Text = Core.ReplaceNullValueAsString(dr_t070podstgmst("kanyusha_kn2"), String.Empty)
         ' 金融機関コード
-        txtKINYUKIKAN_CD.Text = Core.ReplaceNullValueAsString(dt_t070podstgmst("kinyukikan_cd"), String.Empty)
+        txtKINYUKIKAN_CD.Text = Core.ReplaceNullValueAsString(dr_t070podstgmst("kinyukikan_cd"), String.Empty)
         ' 金融機関名
-        txtKINYUKIKAN_NM.Text = Core.ReplaceNullValueAsString(dt_t070podstgmst("kinyukikan_nm"), String.Empty)
+        txtKINYUKIKAN_NM.Text = Core.ReplaceNullValueAsString(dr_t070podstgmst("kinyukikan_nm"), String.Empty)
         ' 支店コード 
-        txtSHITEN_CD.Text = Core.ReplaceNullValueAsString(dt_t070podstgmst("shiten_cd"), String.Empty)
+        txtSHITEN_CD.Text = Core.ReplaceNullValueAsString(dr_t070podstgmst("shiten_cd"), String.Empty)
         ' 支店名
-        txtSHITEN_NM.Text = Core.ReplaceNullValueAsString(dt_t070podstgmst("shiten_nm"), String.Empty)
+        txtSHITEN_NM.Text = Core.ReplaceNullValueAsString(dr_t070podstgmst("shiten_nm"), String.Empty)
         '金融機関種別
-        cmbKINYUKIKAN_SBT.Value = Core.ReplaceNullValueAsString(dt_t070podstgmst("kinyukikan_sbt"), String.Empty)
+        cmbKINYUKIKAN_SBT.Value = Core.ReplaceNullValueAsString(dr_t070podstgmst("kinyukikan_sbt"), String.Empty)
         '口座種別
-        cmbBANK_ACCOUNT_SBT.Value = Core.ReplaceNullValueAsString(dt_t070podstgmst("bank_account_sbt"), String.Empty)
+        cmbBANK_ACCOUNT_SBT.Value = Core.ReplaceNullValueAsString(dr_t070podstgmst("bank_account_sbt"), String.Empty)
         '預金口座番号(7桁)
-        txtBANK_ACCOUNT.Text = Core.ReplaceNullValueAsString(dt_t070podstgmst("bank_account"), String.Empty)
+        txtBANK_ACCOUNT.Text = Core.ReplaceNullValueAsString(dr_t070podstgmst("bank_account"), String.Empty)
 
         'まとめ
-        If dt_t070podstgmst.Item("matome_use").ToString = "0" Then
+        If dr_t070podstgmst.Item("matome_use").ToString = "0" Then
             ' This only sets the radio buttons. The bundling check further down may still
             ' override them depending on whether bundling is allowed.
             rdoMatomeUse0.Checked = True
-        ElseIf dt_t070podstgmst.Item("matome_use").ToString = "1" Then
+        ElseIf dr_t070podstgmst.Item("matome_use").ToString = "1" Then
             rdoMatomeUse1.Checked = True
         End If
         '消費税課税区分
         '   0(国際郵便のみに課税), 1(国際郵便 + 代引き料金に課税)
-        If dt_t070podstgmst.Item("matome_tax_kbn").ToString = "0" Then
+        If dr_t070podstgmst.Item("matome_tax_kbn").ToString = "0" Then
             ' When the check state changes, checking this runs MatomeTaxKbnStateChange, which
             ' disables Panel5 and forces rdoMatomeTaxCalcKbn3. The calculation method is
             ' loaded after this so that the stored value wins over that forced 3.
             rdoMatomeTaxKbn0.Checked = True
-        ElseIf dt_t070podstgmst.Item("matome_tax_kbn").ToString = "1" Then
+        ElseIf dr_t070podstgmst.Item("matome_tax_kbn").ToString = "1" Then
             rdoMatomeTaxKbn1.Checked = True
         End If
 
         '消費税の計算方法
         '0(合計額に対して計算), 1(項目ごと合計して計算), 2(項目ごと計算して端数処理)
         '   3(差出人ごとの合計額に対して計算)
-        If dt_t070podstgmst.Item("matome_tax_calc_kbn").ToString = "0" Then
+        If dr_t070podstgmst.Item("matome_tax_calc_kbn").ToString = "0" Then
             rdoMatomeTaxCalcKbn0.Checked = True
-        ElseIf dt_t070podstgmst.Item("matome_tax_calc_kbn").ToString = "1" Then
+        ElseIf dr_t070podstgmst.Item("matome_tax_calc_kbn").ToString = "1" Then
             rdoMatomeTaxCalcKbn1.Checked = True
-        ElseIf dt_t070podstgmst.Item("matome_tax_calc_kbn").ToString = "2" Then
+        ElseIf dr_t070podstgmst.Item("matome_tax_calc_kbn").ToString = "2" Then
             rdoMatomeTaxCalcKbn2.Checked = True
-        ElseIf dt_t070podstgmst.Item("matome_tax_calc_kbn").ToString = "3" Then
+        ElseIf dr_t070podstgmst.Item("matome_tax_calc_kbn").ToString = "3" Then
             rdoMatomeTaxCalcKbn3.Checked = True
         End If
 
@@ -178,7 +170,7 @@ Partial Public Class CodSettingsForm
                 Panel2.Enabled = True
                 Panel5.Enabled = True
                 cmbMatomeUse.Enabled = True
-                cmbMatomeUse.SelectedValue = Core.ReplaceNullValueAsString(dt_t070podstgmst("matome_use"), "0")
+                cmbMatomeUse.SelectedValue = Core.ReplaceNullValueAsString(dr_t070podstgmst("matome_use"), "0")
             Else
                 ' When bundling is not allowed, the stored bundling choice is discarded and
                 ' the tax scope is reset to option 0. The panels stay disabled.
@@ -207,7 +199,7 @@ Partial Public Class CodSettingsForm
                         Panel2.Enabled = True
                         Panel5.Enabled = True
                         cmbMatomeUse.Enabled = True
-                        cmbMatomeUse.SelectedValue = Core.ReplaceNullValueAsString(dt_t070podstgmst("matome_use"), "0")
+                        cmbMatomeUse.SelectedValue = Core.ReplaceNullValueAsString(dr_t070podstgmst("matome_use"), "0")
                     Else
                         rdoMatomeUse0.Checked = True
                         lblMatomeUse.Text = "しない"
@@ -243,18 +235,18 @@ Partial Public Class CodSettingsForm
         ElseIf control.GetType.Equals(GetType(DropDown)) Then
             ' A drop-down with no selection yields "" rather than throwing on ToString.
             If CType(control, DropDown).SelectedValue Is Nothing Then
-                Return CStr("")
+                Return ""
             Else
                 Return CType(control, DropDown).SelectedValue.ToString()
             End If
         ElseIf control.GetType.Equals(GetType(CheckBoxEx)) Then
             ' Check boxes map to the flag strings "1" and "0".
             If CType(control, CheckBoxEx).Checked = True Then
-                Return CStr("1")
+                Return "1"
             End If
-            Return CStr("0")
+            Return "0"
         Else
-            Return CStr(String.Empty)
+            Return String.Empty
         End If
 
     End Function
