@@ -137,7 +137,7 @@ Public Class Ent420107M25P01V02
 
             preQuery.ExecuteNoQuery()
             da.Commit()
-        Catch ex As Exception
+        Catch
             da.Rollback()
             Throw
         Finally

@@ -165,30 +165,30 @@ Public Class Frm420107M25P01V02
         End If
         ' The record is queried again at submit time instead of reusing the value from load, so
         ' insert or update follows the current state of the record.
-        Dim aryRow As DataRow = service.GetPodStgList()
-        If aryRow Is Nothing Then
+        Dim drPodStg As DataRow = service.GetPodStgList()
+        If drPodStg Is Nothing Then
             m_ExistedRecord = False
         Else
             m_ExistedRecord = True
         End If
-        Dim psb As DialogResult
+        Dim dlgRet As DialogResult
         If SystemContext.AllowConfirmMsg Then
             If m_ExistedRecord = True Then
-                psb = MessageBox.Show(MessageManger.GetMessage("I0742010010", "料金設定"), _
+                dlgRet = MessageBox.Show(MessageManger.GetMessage("I0742010010", "料金設定"), _
                                         "情報", MessageBoxButtons.OKCancel, _
                                         MessageBoxIcon.Question)
             Else
-                psb = MessageBox.Show(MessageManger.GetMessage("I0742010009", "料金設定"), _
+                dlgRet = MessageBox.Show(MessageManger.GetMessage("I0742010009", "料金設定"), _
                                                             "情報", MessageBoxButtons.OKCancel, _
                                                             MessageBoxIcon.Question)
             End If
         Else
             ' If confirmation messages are turned off, the save goes ahead as if OK had been
             ' pressed.
-            psb = Windows.Forms.DialogResult.OK
+            dlgRet = Windows.Forms.DialogResult.OK
         End If
 
-        If psb <> DialogResult.OK Then
+        If dlgRet <> DialogResult.OK Then
             Exit Sub
         End If
         If m_ExistedRecord = True Then
@@ -211,8 +211,8 @@ Public Class Frm420107M25P01V02
     ''' <remarks></remarks>
     Public Sub SetFormData()
 
-        Dim aryPodStg As DataRow = service.GetPodStgList()
-        If aryPodStg Is Nothing Then
+        Dim drPodStg As DataRow = service.GetPodStgList()
+        If drPodStg Is Nothing Then
             m_ExistedRecord = False
             ' When there is no saved record, these defaults apply. Note that the print option
             ' falls back to 0 here, while the designer default is 1.
@@ -227,14 +227,14 @@ Public Class Frm420107M25P01V02
         m_ExistedRecord = True
 
         '出荷の方法
-        If aryPodStg.Item("hasso_kbn").ToString = "2" Then
+        If drPodStg.Item("hasso_kbn").ToString = "2" Then
             Me.rdoHassoKbn2.Checked = True
         Else
             Me.rdoHassoKbn1.Checked = True
         End If
-        Me.txtCalZip.Text = Utility.Core.ReplaceNullValueAsString(aryPodStg.Item("cal_zip"), "")
-        Me.txtShopNm.Text = Utility.Core.ReplaceNullValueAsString(aryPodStg.Item("shop_nm"), "")
-        If aryPodStg.Item("unchin_print_kbn").ToString = "1" Then
+        Me.txtCalZip.Text = Utility.Core.ReplaceNullValueAsString(drPodStg.Item("cal_zip"), "")
+        Me.txtShopNm.Text = Utility.Core.ReplaceNullValueAsString(drPodStg.Item("shop_nm"), "")
+        If drPodStg.Item("unchin_print_kbn").ToString = "1" Then
             Me.rdoUnchinPrintKbn1.Checked = True
         Else
             Me.rdoUnchinPrintKbn0.Checked = True
@@ -242,36 +242,35 @@ Public Class Frm420107M25P01V02
 
 
         '支払いの方法
-        If aryPodStg.Item("nouhin_kbn").ToString = "1" Then
+        If drPodStg.Item("nouhin_kbn").ToString = "1" Then
             Me.rdoNouhinKbn1.Checked = True
-        ElseIf aryPodStg.Item("nouhin_kbn").ToString = "2" Then
+        ElseIf drPodStg.Item("nouhin_kbn").ToString = "2" Then
             Me.rdoNouhinKbn2.Checked = True
         Else
             Me.rdoNouhinKbn0.Checked = True
         End If
         ' Any specal_unchin_kbn outside 1 to 3 falls back to option 0.
-        If aryPodStg.Item("specal_unchin_kbn").ToString = "1" Then
+        If drPodStg.Item("specal_unchin_kbn").ToString = "1" Then
             Me.rdoSpecalUnchinKbn1.Checked = True
-        ElseIf aryPodStg.Item("specal_unchin_kbn").ToString = "2" Then
+        ElseIf drPodStg.Item("specal_unchin_kbn").ToString = "2" Then
             Me.rdoSpecalUnchinKbn2.Checked = True
-        ElseIf aryPodStg.Item("specal_unchin_kbn").ToString = "3" Then
+        ElseIf drPodStg.Item("specal_unchin_kbn").ToString = "3" Then
             Me.rdoSpecalUnchinKbn3.Checked = True
         Else
             Me.rdoSpecalUnchinKbn0.Checked = True
         End If
-        Me.txtCustomerNo.Text = Utility.Core.ReplaceNullValueAsString(aryPodStg.Item("customer_no"), "")
-        Me.txtAcceptNo.Text = Utility.Core.ReplaceNullValueAsString(aryPodStg.Item("accept_no"), "")
-        Me.txtAcceptNo.Text = Utility.Core.ReplaceNullValueAsString(aryPodStg.Item("accept_no"), "")
-        Me.txtAcceptName.Text = Utility.Core.ReplaceNullValueAsString(aryPodStg.Item("accept_name"), "")
-        If aryPodStg.Item("another_shop_kbn").ToString = "1" Then
+        Me.txtCustomerNo.Text = Utility.Core.ReplaceNullValueAsString(drPodStg.Item("customer_no"), "")
+        Me.txtAcceptNo.Text = Utility.Core.ReplaceNullValueAsString(drPodStg.Item("accept_no"), "")
+        Me.txtAcceptName.Text = Utility.Core.ReplaceNullValueAsString(drPodStg.Item("accept_name"), "")
+        If drPodStg.Item("another_shop_kbn").ToString = "1" Then
             Me.chkAnotherShopKbn.Checked = True
         Else
             Me.chkAnotherShopKbn.Checked = False
         End If
-        Me.txtAnotherShopNm.Text = Utility.Core.ReplaceNullValueAsString(aryPodStg.Item("another_shop_nm"), "")
+        Me.txtAnotherShopNm.Text = Utility.Core.ReplaceNullValueAsString(drPodStg.Item("another_shop_nm"), "")
 
         ''#23350対応---------20130313--------Start
-        m_AnotherShopNm = Utility.Core.ReplaceNullValueAsString(aryPodStg.Item("another_shop_nm"), "")
+        m_AnotherShopNm = Utility.Core.ReplaceNullValueAsString(drPodStg.Item("another_shop_nm"), "")
         ''#23350対応---------20130313--------End
 
         SetNouhinKbnChangeState()
@@ -352,8 +351,7 @@ Public Class Frm420107M25P01V02
             MessageBox.Show(MessageManger.GetMessage("E0742019041", "郵便番号", "3"), "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If
-        Dim _row As T021PostalCodeList.PostalRow = Nothing
-        _row = JISUtility.ConvertZipToJis(txtCalZip.Text.Replace("-", "").Replace("_", ""))
+        Dim _row As T021PostalCodeList.PostalRow = JISUtility.ConvertZipToJis(txtCalZip.Text.Replace("-", "").Replace("_", ""))
         ' The box is only overwritten when the lookup returns a PslNum. Otherwise the typed value
         ' stays.
         If _row.PslNum <> String.Empty Then
